@@ -13,7 +13,7 @@ Namespace My
         
         <Global.System.Diagnostics.DebuggerStepThroughAttribute()>  _
         Protected Overrides Sub OnCreateMainForm()
-            Me.MainForm = Global.Tarot_and_the_Tree_of_Life.Form1
+            Me.MainForm = Global.Tarot_and_the_Tree_of_Life.CardEditorForm
         End Sub
     End Class
 End Namespace
