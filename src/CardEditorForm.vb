@@ -5,18 +5,15 @@ Public Class CardEditorForm
     Dim index As String
     Private Sub ComboBox1_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ComboBox1.SelectedIndexChanged
         Dim sIndex As String = ComboBox1.Text
+        index = sIndex
         If bw IsNot Nothing Then bw.Close()
         ' The card number itself is the file name, relative to the working directory.
         br = File.Open(sIndex, FileMode.Open, FileAccess.Read)
         lblFileStatus.Text = "File Status: " + sIndex + "Open."
-        ' VB sizes this array at 30001 bytes, so longer files load truncated.
-        Dim output(30000) As Byte
+        Dim output(br.Length) As Byte
         Dim count As Integer = br.Read(output, 0, output.Length)
         db_editor.Text = System.Text.Encoding.ASCII.GetString(output, 0, count)
         br.Close()
-        ' FileMode.Create empties the file now; its text lives only in db_editor until Button2
-        ' writes it.
-        bw = File.Open(sIndex, FileMode.Create, FileAccess.Write)
 
     End Sub
 
@@ -27,6 +24,7 @@ Public Class CardEditorForm
     Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
         Dim input(30000) As Byte
         input = System.Text.Encoding.ASCII.GetBytes(db_editor.Text)
+        bw = File.Open(index, FileMode.Create, FileAccess.Write)
         bw.Write(input, 0, input.Length)
         lblFileStatus.Text = "File Status: " + index + "Closed+Saved."
         bw.Close()
