@@ -6,7 +6,6 @@ Public Class CardEditorForm
     Private Sub ComboBox1_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ComboBox1.SelectedIndexChanged
         Dim sIndex As String = ComboBox1.Text
         index = sIndex
-        If bw IsNot Nothing Then bw.Close()
         ' The card number itself is the file name, relative to the working directory.
         br = File.Open(sIndex, FileMode.Open, FileAccess.Read)
         lblFileStatus.Text = "File Status: " + sIndex + "Open."
