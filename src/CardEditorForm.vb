@@ -11,7 +11,7 @@ Public Class CardEditorForm
         lblFileStatus.Text = "File Status: " + sIndex + "Open."
         Dim output(br.Length) As Byte
         Dim count As Integer = br.Read(output, 0, output.Length)
-        db_editor.Text = System.Text.Encoding.ASCII.GetString(output, 0, count)
+        db_editor.Text = System.Text.Encoding.UTF8.GetString(output, 0, count)
         br.Close()
 
     End Sub
@@ -21,8 +21,9 @@ Public Class CardEditorForm
     End Sub
 
     Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
+        If index Is Nothing Then Exit Sub
         Dim input(30000) As Byte
-        input = System.Text.Encoding.ASCII.GetBytes(db_editor.Text)
+        input = System.Text.Encoding.UTF8.GetBytes(db_editor.Text)
         bw = File.Open(index, FileMode.Create, FileAccess.Write)
         bw.Write(input, 0, input.Length)
         lblFileStatus.Text = "File Status: " + index + "Closed+Saved."

@@ -46,6 +46,8 @@ Public Class CardEditorFormTests
 
     <Fact>
     Public Sub SaveReplacesTheCardEachTime()
+        form.Button2.PerformClick()
+        Assert.Equal("File Status: ", form.lblFileStatus.Text)
         SelectCard("2")
         form.db_editor.Text = "Emperor"
         form.Button2.PerformClick()
