@@ -22,8 +22,7 @@ Public Class CardEditorForm
 
     Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
         If index Is Nothing Then Exit Sub
-        Dim input(30000) As Byte
-        input = System.Text.Encoding.UTF8.GetBytes(db_editor.Text)
+        Dim input As Byte() = System.Text.Encoding.UTF8.GetBytes(db_editor.Text)
         bw = File.Open(index, FileMode.Create, FileAccess.Write)
         bw.Write(input, 0, input.Length)
         lblFileStatus.Text = "File Status: " + index + "Closed+Saved."
