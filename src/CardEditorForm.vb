@@ -4,11 +4,10 @@ Public Class CardEditorForm
     Dim bw As FileStream
     Dim index As String
     Private Sub ComboBox1_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ComboBox1.SelectedIndexChanged
-        Dim sIndex As String = ComboBox1.Text
-        index = sIndex
+        index = ComboBox1.Text
         ' The card number itself is the file name, relative to the working directory.
-        br = File.Open(sIndex, FileMode.Open, FileAccess.Read)
-        lblFileStatus.Text = "File Status: " + sIndex + "Open."
+        br = File.Open(index, FileMode.Open, FileAccess.Read)
+        lblFileStatus.Text = "File Status: " + index + "Open."
         Dim output(br.Length) As Byte
         Dim count As Integer = br.Read(output, 0, output.Length)
         db_editor.Text = System.Text.Encoding.UTF8.GetString(output, 0, count)
